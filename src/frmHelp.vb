@@ -202,7 +202,10 @@ Public Class frmHelp
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         PrintPreviewDialog1.AutoScale = False
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
+        Dim controller As System.Drawing.Printing.PrintController = PrintDocument1.PrintController
         PrintPreviewDialog1.ShowDialog()
+        ' Mono's preview leaves its own controller on the document; put the printer's back.
+        PrintDocument1.PrintController = controller
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
