@@ -164,6 +164,8 @@ Public Class frmHelp
 
         ' Draw text for this page from first character not already printed to last chartacter able to fit
         e.Graphics.DrawString(Mid(RichTextBox1.Text, f + 1), fnt, Brushes.Black, PrintArea, sf)
+        fnt.Dispose()
+        sf.Dispose()
 
         ' This must use the same font, size and format that DrawString used, or pages would skip
         ' or repeat text.
