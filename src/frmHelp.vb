@@ -115,7 +115,7 @@ Public Class frmHelp
         Dim fnt As New Font("Microsoft Sans Serif", 8.25)
 
 
-        Dim SwappedPrintableHeight, PrintableWidth, PrintableHeight, PrintableX, PrintableY As Integer
+        Dim PrintableHeight, PrintableWidth, PrintableX, PrintableY As Integer
 
         ' The sizes come from the document's default page settings, which the print dialog edits
         ' through PrintDialog1.Document.
@@ -123,7 +123,7 @@ Public Class frmHelp
 
             ' PaperSize and Margins are in hundredths of an inch. For example, Letter paper is 850
             ' x 1100 with 100 margins all round, giving a 650 x 900 printable area.
-            SwappedPrintableHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
+            PrintableHeight = .PaperSize.Height - .Margins.Top - .Margins.Bottom
             PrintableWidth = .PaperSize.Width - .Margins.Left - .Margins.Right
             PrintableX = .Margins.Left
             PrintableY = .Margins.Top
@@ -135,20 +135,20 @@ Public Class frmHelp
             ' widths in "portrait" first then swap if the page is landscape
 
             Dim a As Integer
-            a = SwappedPrintableHeight
+            a = PrintableHeight
 
-            SwappedPrintableHeight = PrintableWidth
+            PrintableHeight = PrintableWidth
             PrintableWidth = a
 
         End If
 
         ' number of lines per page
-        Dim LinesPerPage As Integer = SwappedPrintableHeight / fnt.Height
+        Dim LinesPerPage As Integer = PrintableHeight / fnt.Height
 
 
         ' The drawing rectangle starts at the top-left margin and matches the size passed to
         ' MeasureString.
-        Dim PrintArea As New RectangleF(PrintableX, PrintableY, PrintableWidth, SwappedPrintableHeight)
+        Dim PrintArea As New RectangleF(PrintableX, PrintableY, PrintableWidth, PrintableHeight)
 
         ' Format string to draw string by line, rather than character.
         Dim sf As New StringFormat(StringFormatFlags.LineLimit)
@@ -160,7 +160,7 @@ Public Class frmHelp
         ' CharsFitted counts only whole lines that fit, so no line is cut in half at the bottom of
         ' a page. For example, if page one fits 2400 characters, page two starts at Mid(text,
         ' 2401).
-        e.Graphics.MeasureString(Mid(RichTextBox1.Text, f + 1), fnt, New SizeF(PrintableWidth, SwappedPrintableHeight), sf, CharsFitted, LinesFilled)
+        e.Graphics.MeasureString(Mid(RichTextBox1.Text, f + 1), fnt, New SizeF(PrintableWidth, PrintableHeight), sf, CharsFitted, LinesFilled)
 
         ' Draw text for this page from first character not already printed to last chartacter able to fit
         e.Graphics.DrawString(Mid(RichTextBox1.Text, f + 1), fnt, Brushes.Black, PrintArea, sf)
