@@ -106,10 +106,10 @@ Public Class frmHelp
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' f counts the characters already printed and survives between PrintPage calls, so each
-        ' page resumes where the previous one stopped. It is reset to 0 after the last page, so
-        ' the next preview or print starts from the beginning again.
-        Static f As Integer
+        ' CharsPrinted survives between PrintPage calls, so each page resumes where the previous one
+        ' stopped. It is reset to 0 after the last page, so the next preview or print starts from the
+        ' beginning again.
+        Static CharsPrinted As Integer
 
         ' set font
         Dim fnt As New Font("Microsoft Sans Serif", 8.25)
@@ -156,29 +156,29 @@ Public Class frmHelp
         ' Measure string.
         Dim LinesFilled, CharsFitted As Integer
 
-        ' Mid is 1-based, so f + 1 is the first character not yet printed. With LineLimit,
+        ' Mid is 1-based, so CharsPrinted + 1 is the first character not yet printed. With LineLimit,
         ' CharsFitted counts only whole lines that fit, so no line is cut in half at the bottom of
         ' a page. For example, if page one fits 2400 characters, page two starts at Mid(text,
         ' 2401).
-        e.Graphics.MeasureString(Mid(RichTextBox1.Text, f + 1), fnt, New SizeF(PrintableWidth, PrintableHeight), sf, CharsFitted, LinesFilled)
+        e.Graphics.MeasureString(Mid(RichTextBox1.Text, CharsPrinted + 1), fnt, New SizeF(PrintableWidth, PrintableHeight), sf, CharsFitted, LinesFilled)
 
         ' Draw text for this page from first character not already printed to last chartacter able to fit
-        e.Graphics.DrawString(Mid(RichTextBox1.Text, f + 1), fnt, Brushes.Black, PrintArea, sf)
+        e.Graphics.DrawString(Mid(RichTextBox1.Text, CharsPrinted + 1), fnt, Brushes.Black, PrintArea, sf)
         fnt.Dispose()
         sf.Dispose()
 
         ' This must use the same font, size and format that DrawString used, or pages would skip
         ' or repeat text.
-        f = f + CharsFitted
+        CharsPrinted = CharsPrinted + CharsFitted
 
         ' Check for more pages
-        If f < Len(RichTextBox1.Text) Then
+        If CharsPrinted < Len(RichTextBox1.Text) Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
             ' Without this reset, a preview followed by a print would start past the end of the
             ' text and print an empty page.
-            f = 0
+            CharsPrinted = 0
         End If
 
     End Sub
@@ -199,7 +199,7 @@ Public Class frmHelp
 
     ''' <summary>
     ''' The preview renders PrintDocument1 through the same PrintPage handler, so a completed
-    ''' preview leaves f back at 0.
+    ''' preview leaves CharsPrinted back at 0.
     ''' </summary>
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         PrintPreviewDialog1.AutoScale = False
