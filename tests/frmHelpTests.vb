@@ -1,5 +1,5 @@
 ''' <summary>
-''' One test a job of the Quick Help window, each through a frmHelp created and shown as the
+''' Tests of the Quick Help window, each through a frmHelp created and shown as the
 ''' program does it.
 ''' </summary>
 Public Class frmHelpTests
